@@ -1,0 +1,27 @@
+Imports System.Drawing.Drawing2D
+
+Public Class frmAbout
+
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        MyBase.New()
+
+        InitializeComponent()
+    End Sub
+
+    Private Sub frmAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+    '******************************************************************
+    Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+
+        ' The gradient is sized to the clip rectangle, so each repainted region gets its own full
+        ' gold-to-orange sweep.
+        Dim Hatch As New LinearGradientBrush(e.ClipRectangle, Color.Gold, Color.Orange, LinearGradientMode.BackwardDiagonal)
+        e.Graphics.FillRectangle(Hatch, e.ClipRectangle)
+        Hatch.Dispose()
+
+    End Sub
+
+End Class
