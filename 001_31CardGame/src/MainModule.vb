@@ -18,6 +18,15 @@ Module MainModule
         InEqualWinsNoOne = 3
     End Enum
 
+    ''' <summary>
+    ''' The winner of the round; WhoWins holds 0 until one is decided.
+    ''' </summary>
+    Enum WhoWon
+        Computer = 1
+        Player = 2
+        NoOne = 3
+    End Enum
+
     Sub main()
         Try
             SoundUse = True

@@ -95,5 +95,15 @@ Public Class ClsCards
         SeaShell = 6
         Tropic = 7
         Weave = 8
+        ' The program's names for the same eight backs; French names none of them.
+        French = 0
+        Style31CardGame = Castle
+        NetGripStyle = Fish
+        AppleGreenStyle = Flowers
+        MonkeyBlueStyle = Hand
+        GreenBottleStyle = Robot
+        ClassicalStyle = SeaShell
+        CelestialStyle = Tropic
+        ChickenDropStyle = Weave
     End Enum
 End Class

@@ -1,0 +1,26 @@
+Public Class LightButtonTests
+
+    Private Shared Sub Raise(ByVal button As LightButton.LightButton, ByVal name As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(button, New Object() {e})
+    End Sub
+
+    <Fact>
+    Public Sub HoverEnlargesAndBoldsThenLeaveRestores()
+        Dim button As New LightButton.LightButton
+        button.Enlarge = True
+        button.EnlargePercent = "10"
+        button.Location = New Point(50, 50)
+        Dim statuses As New List(Of LightButton.LightButton.StatusButtonEnum)
+        AddHandler button.StatusButtonChanged, Sub(s) statuses.Add(s)
+
+        Raise(button, "OnMouseEnter", EventArgs.Empty)
+        Assert.Equal(New Rectangle(40, 40, 116, 44), button.Bounds)
+        Assert.True(button.Font.Bold)
+
+        Raise(button, "OnMouseLeave", EventArgs.Empty)
+        Assert.Equal(New Rectangle(50, 50, 96, 24), button.Bounds)
+        Assert.False(button.Font.Bold)
+        Assert.Equal("StatusOver StatusLeave", String.Join(" ", statuses))
+    End Sub
+
+End Class
