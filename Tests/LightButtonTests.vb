@@ -23,4 +23,17 @@ Public Class LightButtonTests
         Assert.Equal("StatusOver StatusLeave", String.Join(" ", statuses))
     End Sub
 
+    <Fact>
+    Public Sub OnlyTheLeftButtonPressesAndReleases()
+        Dim button As New LightButton.LightButton
+        Dim statuses As New List(Of LightButton.LightButton.StatusButtonEnum)
+        AddHandler button.StatusButtonChanged, Sub(s) statuses.Add(s)
+        Raise(button, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
+        Raise(button, "OnMouseUp", New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
+        Raise(button, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Assert.Equal(Color.Blue, button.BackColor)
+        Raise(button, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Assert.Equal("StatusDown StatusUp", String.Join(" ", statuses))
+    End Sub
+
 End Class
