@@ -1,9 +1,5 @@
 Public Class CardsTests
 
-    Private Shared Function Colour(ByVal img As Image) As Integer
-        Return CType(img, Bitmap).GetPixel(16, 16).ToArgb()
-    End Function
-
     <Fact>
     Public Sub DeckGivesFacesBacksAndValues()
         Dim deck As New Cards.ClsCards

@@ -18,10 +18,6 @@ Public Class GameTests
 
     Const White As Integer = &HFFFFFFFF
 
-    Private Shared Function Colour(ByVal img As Image) As Integer
-        Return CType(img, Bitmap).GetPixel(16, 16).ToArgb()
-    End Function
-
     Private Shared Function Slot(ByVal name As String) As Image
         Return CType(fMain.Controls.Find(name, True)(0), PictureBox).Image
     End Function
@@ -29,10 +25,6 @@ Public Class GameTests
     Private Shared Function Member(ByVal name As String) As Reflection.FieldInfo
         Return GetType(frmMain).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
     End Function
-
-    Private Shared Sub Raise(ByVal target As Control, ByVal name As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, New Object() {e})
-    End Sub
 
     ''' <summary>
     ''' Deals, from a score of nothing, until the computer's hand is not an exact 31, so the
@@ -45,12 +37,18 @@ Public Class GameTests
         Loop While fMain.LblWinLoose.Visible
     End Sub
 
-    ''' <summary>Marks every card dealt but the given ones, then runs the computer's deal.</summary>
-    Private Shared Sub DealComputerFrom(ByVal ParamArray free() As Integer)
+    ''' <summary>Marks every card dealt this round but the given ones.</summary>
+    Private Shared Function MaskAllBut(ByVal ParamArray free() As Integer) As Boolean()
         Dim mask As Boolean() = Member("MaskCard").GetValue(fMain)
         For i As Integer = 0 To 51
             mask(i) = Array.IndexOf(free, i + 1) < 0
         Next
+        Return mask
+    End Function
+
+    ''' <summary>Runs the computer's deal from the given cards alone.</summary>
+    Private Shared Sub DealComputerFrom(ByVal ParamArray free() As Integer)
+        MaskAllBut(free)
         fMain.ImgLstComputerCards.Images.Clear()
         GetType(frmMain).GetMethod("SetComputerCards", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fMain, Nothing)
     End Sub
@@ -270,10 +268,7 @@ Public Class GameTests
     <Fact>
     Public Sub NoCardIsDealtTwiceInARound()
         Deal()
-        Dim mask As Boolean() = Member("MaskCard").GetValue(fMain)
-        For i As Integer = 0 To 51
-            mask(i) = i <> 6
-        Next
+        Dim mask As Boolean() = MaskAllBut(7)
         fMain.LCmdGetCard.PerformClick()
         Assert.Equal("7", fMain.LblSynPlayer.Text)
         Assert.True(mask(6))

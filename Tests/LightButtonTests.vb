@@ -1,9 +1,5 @@
 Public Class LightButtonTests
 
-    Private Shared Sub Raise(ByVal button As LightButton.LightButton, ByVal name As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(button, New Object() {e})
-    End Sub
-
     <Fact>
     Public Sub HoverEnlargesAndBoldsThenLeaveRestores()
         Dim button As New LightButton.LightButton
