@@ -100,6 +100,19 @@ Public Class GameTests
         Assert.Equal("Έχασες!", fMain.LblWinLoose.Text)
         Assert.Equal("0 / 1", fMain.LblScore.Text)
         Assert.False(fMain.LCmdGetCard.Visible Or fMain.LCmdStop.Visible)
+
+        ' Take card, Stop and New clicked while the cards turn over do nothing: 31 wins once.
+        Deal()
+        Member("intPontoiPlayer").SetValue(fMain, 31)
+        fMain.BeginInvoke(New MethodInvoker(AddressOf fMain.LCmdGetCard.PerformClick))
+        fMain.BeginInvoke(New MethodInvoker(AddressOf fMain.LCmdStop.PerformClick))
+        fMain.BeginInvoke(New MethodInvoker(AddressOf fMain.LcmdNew.PerformClick))
+        fMain.LCmdStop.PerformClick()
+        Assert.Equal("Κέρδισες!", fMain.LblWinLoose.Text)
+        Assert.Equal("1 / 1", fMain.LblScore.Text)
+        Assert.Null(Slot("ImgPlayer1"))
+        Assert.Equal(White, Colour(Slot("ImgComputer1")))
+        Assert.False(fMain.LCmdGetCard.Visible Or fMain.LCmdStop.Visible)
     End Sub
 
     <Fact>
@@ -206,6 +219,8 @@ Public Class GameTests
         Loop
         Assert.True(icons.Count >= 5)
         Assert.Equal(4, indexes.Count)
+        ' The icon on the window is still usable.
+        Assert.NotNull(fMain.Icon.ToBitmap())
     End Sub
 
     ''' <summary>

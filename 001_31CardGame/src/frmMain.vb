@@ -65,7 +65,9 @@ Public Class frmMain
     Private Sub TimerIconForm_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerIconForm.Tick
         On Error Resume Next
         ' Loads 0.ico to 3.ico in turn from the current directory, once per 1000 ms tick. If a
-        ' file is missing, On Error Resume Next leaves the icon unchanged.
+        ' file is missing, On Error Resume Next leaves the icon unchanged. The icon replaced is
+        ' released.
+        Dim oldIcon As System.Drawing.Icon = iconForm
         iconForm = New System.Drawing.Icon(IconIndex & ".ico")
         Me.Icon = iconForm
         If IconIndex < 3 Then
@@ -73,7 +75,7 @@ Public Class frmMain
         Else
             IconIndex = 0
         End If
-        iconForm.Dispose()
+        If Not oldIcon Is Nothing And Not oldIcon Is iconForm Then oldIcon.Dispose()
     End Sub
 
     Private Sub ClearMaskTable()
@@ -93,6 +95,7 @@ Public Class frmMain
 
     Private Sub NewGame()
         'enarksi
+        If TimerRuns = True Then Exit Sub
         Try
             ClearMaskTable()
             ClearImages()
@@ -256,6 +259,7 @@ Public Class frmMain
     Private Sub LCmdGetCard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LCmdGetCard.Click
         Dim bl As Boolean
         bl = True
+        If TimerRuns = True Then Exit Sub
 
         Try
             Do
@@ -288,6 +292,7 @@ Public Class frmMain
     End Sub
 
     Private Sub StopPlayer()
+        If TimerRuns = True Then Exit Sub
 
         Try
             Me.LblSynPlayer.Visible = True
@@ -410,7 +415,8 @@ Public Class frmMain
 
     ''' <summary>
     ''' Spins while pumping messages until TimerCards fires. DoEvents lets the timer tick and the
-    ''' form repaint, and clicks made during the pause are handled inside this loop.
+    ''' form repaint, and clicks made during the pause are handled inside this loop; New, Take card
+    ''' and Stop do nothing while TimerRuns is set.
     ''' </summary>
     Private Sub PauseApplication(ByVal msecond As Integer)
         Dim truebool As Boolean = True
