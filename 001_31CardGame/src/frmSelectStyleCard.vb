@@ -75,9 +75,9 @@ Public Class frmSelectStyleCard
    Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
       MyBase.OnPaint(e)
       On Error Resume Next
-      ' An empty clip rectangle makes the brush constructor throw, which is why errors are ignored
-      ' here.
-      Dim brush As New Drawing2D.LinearGradientBrush(e.ClipRectangle, Color.Brown, Color.Yellow, Drawing2D.LinearGradientMode.ForwardDiagonal)
+      ' The gradient is sized to the whole form, so a repainted region continues the one sweep. An
+      ' empty client area makes the brush constructor throw, which is why errors are ignored here.
+      Dim brush As New Drawing2D.LinearGradientBrush(Me.ClientRectangle, Color.Brown, Color.Yellow, Drawing2D.LinearGradientMode.ForwardDiagonal)
       e.Graphics.FillRectangle(brush, e.ClipRectangle)
       brush.Dispose()
    End Sub

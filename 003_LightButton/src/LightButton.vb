@@ -324,9 +324,9 @@ Public Class LightButton
         Me.BackColor2 = Me.BackColorOver2
         Me.ForeColor = Me.ForeColorOver
         '*************************************************
-        Me._FontButton = New Font(Me.Font, Me.Font.Style)
+        Me._FontButton = Me.Font
 
-        ' The current font is copied first so MouseLeave can undo the bold.
+        ' The current font is kept first so MouseLeave can undo the bold.
         Me.Font = New Font(Me.Font, FontStyle.Bold)
 
         '*************************************************
@@ -347,8 +347,10 @@ Public Class LightButton
         Me.BackColor2 = Me._BackColorNormal2
         Me.ForeColor = _ForeColorNormal 'Κατάσταση Normal
         '*************************************************
+        Dim fontBold As Font = Me.Font
         Me.Font = _FontButton
-        ' Cleared after use; the next MouseEnter makes a new copy.
+        If Not _FontButton Is Nothing Then fontBold.Dispose()
+        ' Cleared after use; the next MouseEnter keeps the font again.
         Me._FontButton = Nothing
         If (Me.Enlarge = True) Then
             Me.SizeButton("Small")
@@ -364,7 +366,7 @@ Public Class LightButton
         If e.Button = System.Windows.Forms.MouseButtons.Left Then
 
             Me.BackColor = Me.BackColorDown
-            Me.BackColorDown2 = Me._BackColorDown2
+            Me.BackColor2 = Me.BackColorDown2
             Me.ForeColor = Me.ForeColorDown
 
             Me._WhatMouseStatus = "Down"
@@ -481,20 +483,23 @@ Public Class LightButton
             Dim r As Rectangle = Me.ClientRectangle
             ' A thicker frame in the text colour marks focus, drawn over the whole client area.
             If Me.ContainsFocus Then
-                pevent.Graphics.DrawRectangle(New Pen(Me.ForeColor, 3), r)
+                Using penFocus As New Pen(Me.ForeColor, 3)
+                    pevent.Graphics.DrawRectangle(penFocus, r)
+                End Using
             Else
             End If
             g = Nothing 'Έλεγχος αποδεσμευσης
             r = Nothing
             fr1 = New Rectangle()
             cep = New RectangleF()
-            brushup = Nothing
+            brushup.Dispose()
 
-            brushdown = Nothing
+            brushdown.Dispose()
 
-            penBorder = Nothing
+            penBorder.Dispose()
 
-            brushFore = Nothing
+            brushFore.Dispose()
+            brushdisabled.Dispose()
 
         Else
         End If
@@ -516,7 +521,6 @@ Public Class LightButton
     End Sub
     Protected Overrides Sub OnPaintBackground(ByVal pevent As System.Windows.Forms.PaintEventArgs)
         MyBase.OnPaintBackground(pevent)
-        Me.Refresh()
     End Sub
     Protected Overrides Sub OnGotFocus(ByVal e As System.EventArgs)
         ' Repaint so the focus frame appears.

@@ -16,9 +16,9 @@ Public Class frmAbout
     '******************************************************************
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
 
-        ' The gradient is sized to the clip rectangle, so each repainted region gets its own full
+        ' The gradient is sized to the whole form, so a repainted region continues the one
         ' gold-to-orange sweep.
-        Dim Hatch As New LinearGradientBrush(e.ClipRectangle, Color.Gold, Color.Orange, LinearGradientMode.BackwardDiagonal)
+        Dim Hatch As New LinearGradientBrush(Me.ClientRectangle, Color.Gold, Color.Orange, LinearGradientMode.BackwardDiagonal)
         e.Graphics.FillRectangle(Hatch, e.ClipRectangle)
         Hatch.Dispose()
 
