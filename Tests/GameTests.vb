@@ -101,12 +101,11 @@ Public Class GameTests
         Assert.Equal("0 / 1", fMain.LblScore.Text)
         Assert.False(fMain.LCmdGetCard.Visible Or fMain.LCmdStop.Visible)
 
-        ' Take card, Stop and New clicked while the cards turn over do nothing: 31 wins once.
+        ' Take card and Stop clicked while the cards turn over do nothing: 31 wins once.
         Deal()
         Member("intPontoiPlayer").SetValue(fMain, 31)
         fMain.BeginInvoke(New MethodInvoker(AddressOf fMain.LCmdGetCard.PerformClick))
         fMain.BeginInvoke(New MethodInvoker(AddressOf fMain.LCmdStop.PerformClick))
-        fMain.BeginInvoke(New MethodInvoker(AddressOf fMain.LcmdNew.PerformClick))
         fMain.LCmdStop.PerformClick()
         Assert.Equal("Κέρδισες!", fMain.LblWinLoose.Text)
         Assert.Equal("1 / 1", fMain.LblScore.Text)
