@@ -132,8 +132,6 @@ Public Class frmMain
     End Sub
 
     Private Sub SetComputerCards()
-        Dim temp As Boolean
-        temp = True
         Dim bl As Boolean
         imgIndex = 1
         bl = False
@@ -147,7 +145,7 @@ Public Class frmMain
                     ' at index n - 1. The draw repeats until it finds a card not yet dealt this
                     ' round.
                     intCard = Int(Rnd() * MaxCards) + 1
-                Loop While (MaskCard(intCard - 1) = temp)
+                Loop While (MaskCard(intCard - 1) = True)
                 MaskCard(intCard - 1) = True
                 ' The real face goes into ImgLstComputerCards while the slot shows only the back.
                 ' Image list index imgIndex - 1 pairs with slot imgIndex, and the reveal and the
@@ -257,14 +255,12 @@ Public Class frmMain
     End Sub
 
     Private Sub LCmdGetCard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LCmdGetCard.Click
-        Dim bl As Boolean
-        bl = True
         If TimerRuns = True Then Exit Sub
 
         Try
             Do
                 intCard = Int(Rnd() * MaxCards) + 1
-            Loop While (MaskCard(intCard - 1) = bl)
+            Loop While (MaskCard(intCard - 1) = True)
 
             MaskCard(intCard - 1) = True
             PutImageInPlayer(imgIndex2, theDeck.SetCardImage(intCard))
@@ -419,11 +415,10 @@ Public Class frmMain
     ''' and Stop do nothing while TimerRuns is set.
     ''' </summary>
     Private Sub PauseApplication(ByVal msecond As Integer)
-        Dim truebool As Boolean = True
         TimerCards.Interval = msecond
         TimerRuns = True
         TimerCards.Enabled = True
-        Do While TimerRuns = truebool
+        Do While TimerRuns = True
             Application.DoEvents()
         Loop
 
