@@ -167,7 +167,7 @@ Public Class frmMain
                 End If
 
                 ' Waits 100 ms between cards so each one appears in turn.
-                PauseApplication(CardNormalHeight)
+                PauseApplication(100)
                 imgIndex += 1
                 ' There are only 12 slots per side, so the deal also stops at 12 cards.
                 If imgIndex > MaxImages Then bl = True
@@ -240,7 +240,7 @@ Public Class frmMain
             For i = 1 To .Count
                 PutImageInComputer(i, .Item(i - 1))
 
-                PauseApplication(CardNormalHeight)
+                PauseApplication(100)
             Next
             ' The list is emptied after the reveal, so a later call shows no cards.
             .Clear()
