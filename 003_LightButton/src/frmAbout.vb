@@ -18,9 +18,9 @@ Public Class frmAbout
 
         ' The gradient is sized to the whole form, so a repainted region continues the one
         ' gold-to-orange sweep.
-        Dim Hatch As New LinearGradientBrush(Me.ClientRectangle, Color.Gold, Color.Orange, LinearGradientMode.BackwardDiagonal)
-        e.Graphics.FillRectangle(Hatch, e.ClipRectangle)
-        Hatch.Dispose()
+        Dim brush As New LinearGradientBrush(Me.ClientRectangle, Color.Gold, Color.Orange, LinearGradientMode.BackwardDiagonal)
+        e.Graphics.FillRectangle(brush, e.ClipRectangle)
+        brush.Dispose()
 
     End Sub
 
